@@ -53,6 +53,7 @@ Public Class FormMain
                 Dim cleOutlook As RegistryKey = cle.OpenSubKey(sousCle, False)
                 If cleOutlook IsNot Nothing Then
                     bits = CType(cleOutlook.GetValue("Bitness", ""), String)
+                    cleOutlook.Close()
                     If bits = "" Then
                         Return False
                     Else
