@@ -15,9 +15,7 @@ Public Class FormMain
                 If Test_Office2010_32bits_Installee() Then
                     lblinfos.Text = "Vous devez télécharger la version 32 bits." + vbNewLine + "Office 2010 32 bits détecté."
                 Else
-                    Dim OS As OperatingSystem = Environment.OSVersion
-                    Dim v As Integer = OS.Version.Major
-                    Select Case v
+                    Select Case Environment.OSVersion.Version.Major
                         ' Major version 5 is the Windows XP and Server 2003 family; every later
                         ' version falls to Case Else.
                         Case 5
