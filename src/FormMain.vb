@@ -42,13 +42,9 @@ Public Class FormMain
         Try
             Dim bits As String = ""
             If System.Environment.Is64BitOperatingSystem Then
-                Dim cle As RegistryKey
-                Dim sousCle As String
-                cle = Registry.LocalMachine
-                sousCle = "SOFTWARE\Microsoft\Office\14.0\Outlook"
                 ' Registry.LocalMachine reads the view matching this process's bitness, so a
                 ' 32-bit process sees the WOW6432Node keys.
-                Dim cleOutlook As RegistryKey = cle.OpenSubKey(sousCle, False)
+                Dim cleOutlook As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Office\14.0\Outlook", False)
                 If cleOutlook IsNot Nothing Then
                     bits = CType(cleOutlook.GetValue("Bitness", ""), String)
                     cleOutlook.Close()
